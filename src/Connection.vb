@@ -1,0 +1,29 @@
+Imports System.Data.SqlClient
+Imports Microsoft.Win32
+Imports MySql.Data.MySqlClient
+
+Module Connection
+    Public Conn As New MySqlConnection
+    Dim Result As Boolean
+    Dim StrConn As String
+    Public Function OpenDB() As Boolean
+
+        Try
+            ' If the connection is not closed, nothing runs and the result of the previous call is
+            ' returned again.
+            If Conn.State = ConnectionState.Closed Then
+
+                StrConn = "server=203.0.113.20;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=example_twitch;sslMode=Required"
+
+                Conn.ConnectionString = StrConn
+                Conn.Open()
+                Result = True
+
+            End If
+        Catch ex As Exception
+            Result = False
+        End Try
+        Return Result
+    End Function
+
+End Module
