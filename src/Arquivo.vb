@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 
 Public NotInheritable Class Arquivo
     Private Shared Function ObterConexao() As MySqlConnection
-        Dim connectionString = "server=203.0.113.10;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=cynonix_twitch;sslMode=Required"
+        Dim connectionString = My.Settings.conexao_agenda
         Dim conexao As New MySqlConnection(connectionString)
 
         Return conexao

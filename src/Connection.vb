@@ -13,7 +13,7 @@ Module Connection
             ' returned again.
             If Conn.State = ConnectionState.Closed Then
 
-                StrConn = "server=203.0.113.20;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=example_twitch;sslMode=Required"
+                StrConn = My.Settings.conexao_db
 
                 Conn.ConnectionString = StrConn
                 Conn.Open()

@@ -78,7 +78,7 @@ Public Class FrmAgenda
 
         Try
             Dim webClient As New WebClient()
-            Dim status As String = webClient.DownloadString("http://203.0.113.10/~cynonix/admin/cron/handler.php?action=check_refresh")
+            Dim status As String = webClient.DownloadString(My.Settings.servidor & "handler.php?action=check_refresh")
 
             If status = "1" Then
                 MsgLabel.Text = ""
@@ -279,7 +279,7 @@ Public Class FrmAgenda
         Try
             For Each item As Object In ListBox1.Items
                 Dim streamer As String = CStr(item)
-                Dim result As String = wClient.DownloadString(String.Format("http://203.0.113.10/~cynonix/admin/cron/score.php?action=score&viewers={0}&streamer_1={1}&streamer_2={2}&ip_ext=ip_ext&ip_local={3}&host={4}&plataforma={5}&version={6}", TxtStreamer.Text, txtURLA.Text, txtURLB.Text, txtIP.Text, txtHost.Text, plataforma, Versao))
+                Dim result As String = wClient.DownloadString(String.Format(My.Settings.servidor & "score.php?action=score&viewers={0}&streamer_1={1}&streamer_2={2}&ip_ext=ip_ext&ip_local={3}&host={4}&plataforma={5}&version={6}", TxtStreamer.Text, txtURLA.Text, txtURLB.Text, txtIP.Text, txtHost.Text, plataforma, Versao))
             Next
         Catch ex As Exception
             ' Lidar com erros ao fazer a solicitação de rede ou obter a pontuação
@@ -304,7 +304,7 @@ Public Class FrmAgenda
         End Try
     End Sub
     Private Sub login_log_exit()
-        Dim result As String = wClient.DownloadString("http://203.0.113.10/~cynonix/admin/cron/score.php?action=login_log&viewers=" & TxtStreamer.Text & "&actions=Exit_App" &
+        Dim result As String = wClient.DownloadString(My.Settings.servidor & "score.php?action=login_log&viewers=" & TxtStreamer.Text & "&actions=Exit_App" &
                                                    "&ip_ext=ip_ext&ip_local=" & txtIP.Text & "&host=" & txtHost.Text & "&plataforma=" & plataforma & "&version=" & Versao)
 
         If result = "1" Then
@@ -314,7 +314,7 @@ Public Class FrmAgenda
         End If
     End Sub
     Private Sub login_online()
-        Dim result As String = wClient.DownloadString("http://203.0.113.10/~cynonix/admin/cron/handler.php?action=online&username=" & TxtStreamer.Text)
+        Dim result As String = wClient.DownloadString(My.Settings.servidor & "handler.php?action=online&username=" & TxtStreamer.Text)
 
         If result = "1" Then
 
@@ -323,7 +323,7 @@ Public Class FrmAgenda
         End If
     End Sub
     Private Sub login_offline()
-        Dim result As String = wClient.DownloadString("http://203.0.113.10/~cynonix/admin/cron/handler.php?action=offline&username=" & TxtStreamer.Text)
+        Dim result As String = wClient.DownloadString(My.Settings.servidor & "handler.php?action=offline&username=" & TxtStreamer.Text)
 
         If result = "1" Then
 
@@ -460,7 +460,7 @@ Public Class FrmAgenda
 
     Private Sub LogoutAction()
         Try
-            Dim result As String = wClient.DownloadString("http://203.0.113.10/~cynonix/admin/cron/handler.php?action=logout&username=" & TxtStreamer.Text)
+            Dim result As String = wClient.DownloadString(My.Settings.servidor & "handler.php?action=logout&username=" & TxtStreamer.Text)
 
             If result = "1" Then
                 MessageBox.Show("Logout realizado com sucesso!" & vbCrLf & "O App Cynonix Weblurk será encerrado.", "Mensagem", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)

@@ -90,6 +90,33 @@ Namespace My
                 Me("password") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=cynonix_twitch;sslMode=None")>  _
+        Public ReadOnly Property conexao_agenda() As String
+            Get
+                Return CType(Me("conexao_agenda"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=example_twitch;sslMode=None")>  _
+        Public ReadOnly Property conexao_db() As String
+            Get
+                Return CType(Me("conexao_db"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/")>  _
+        Public ReadOnly Property servidor() As String
+            Get
+                Return CType(Me("servidor"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
