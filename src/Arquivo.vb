@@ -38,8 +38,12 @@ Public NotInheritable Class Arquivo
     Public Shared Sub Abrir(arquivo As String)
         Dim p As New ProcessStartInfo()
         ' With the .NET Framework default of shell execute, links and documents open in their
-        ' associated program.
+        ' associated program. Mono's shell execute never reaches xdg-open, so there it is called.
         p.FileName = arquivo
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            p.FileName = "xdg-open"
+            p.Arguments = """" & arquivo & """"
+        End If
         Process.Start(p)
     End Sub
 

@@ -231,7 +231,7 @@ Public Class FrmAgenda
                                     Else
                                         duracaoMedia = TimeSpan.FromMinutes(60) ' Defina uma duração padrão para o último item da lista, se necessário
                                     End If
-                                    If horario <= now AndAlso now < horario.Add(duracaoMedia) Then
+                                    If horario <= userDateTime AndAlso userDateTime < horario.Add(duracaoMedia) Then
 
                                         item.SubItems(Status).Text = "3 - Live em Andamento"
                                         item.BackColor = Color.LightGreen
@@ -527,23 +527,23 @@ Public Class FrmAgenda
     End Sub
 
     Private Sub PontuaçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PontuaçãoToolStripMenuItem.Click
-        Process.Start(Pontuacao)
+        Arquivo.Abrir(Pontuacao)
     End Sub
 
     Private Sub DiscordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DiscordToolStripMenuItem.Click
         Process.Start(Discord)
     End Sub
     Private Sub NETFramework472ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NETFramework472ToolStripMenuItem.Click
-        Process.Start("https://dotnet.microsoft.com/en-us/download/dotnet-framework/thank-you/net472-web-installer")
+        Arquivo.Abrir("https://dotnet.microsoft.com/en-us/download/dotnet-framework/thank-you/net472-web-installer")
     End Sub
 
     Private Sub MicrosoftWebViewerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MicrosoftWebViewerToolStripMenuItem.Click
-        Process.Start("https://developer.microsoft.com/en-us/microsoft-edge/webview2/#download-section")
+        Arquivo.Abrir("https://developer.microsoft.com/en-us/microsoft-edge/webview2/#download-section")
     End Sub
 
     Private Sub InstaladorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InstaladorToolStripMenuItem.Click
         'como instalar o weblurk
-        Process.Start(Instalador)
+        Arquivo.Abrir(Instalador)
     End Sub
 
     Private Sub InstagramToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles InstagramToolStripMenuItem1.Click
@@ -557,7 +557,7 @@ Public Class FrmAgenda
 
     Private Sub TwitchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TwitchToolStripMenuItem.Click
         'link Twitch da Familia Cynonix
-        Process.Start(Twitch)
+        Arquivo.Abrir(Twitch)
     End Sub
 
     Private Sub AgendaDeHoráriosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AgendaDeHoráriosToolStripMenuItem.Click
@@ -576,7 +576,7 @@ Public Class FrmAgenda
     End Sub
 
     Private Sub SiteOficialToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SiteOficialToolStripMenuItem.Click
-        Process.Start(SiteOficial)
+        Arquivo.Abrir(SiteOficial)
     End Sub
 
     Private Sub TiktokToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TiktokToolStripMenuItem.Click
@@ -592,23 +592,23 @@ Public Class FrmAgenda
     End Sub
 
     Private Sub CompartilharIdeiasEComentáriosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompartilharIdeiasEComentáriosToolStripMenuItem.Click
-        Process.Start(Comentarios)
+        Arquivo.Abrir(Comentarios)
     End Sub
 
     Private Sub FaçaUmaDoaçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FaçaUmaDoaçãoToolStripMenuItem.Click
-        Process.Start(donate)
+        Arquivo.Abrir(donate)
     End Sub
 
     Private Sub ApoiadoresToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApoiadoresToolStripMenuItem.Click
-        Process.Start(apoiadores)
+        Arquivo.Abrir(apoiadores)
     End Sub
 
     Private Sub InformaçõesTénicasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformaçõesTénicasToolStripMenuItem.Click
-        Process.Start(info_tecnicas)
+        Arquivo.Abrir(info_tecnicas)
     End Sub
 
     Private Sub RelatarErrosEBugsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RelatarErrosEBugsToolStripMenuItem.Click
-        Process.Start(problemas)
+        Arquivo.Abrir(problemas)
     End Sub
 
 End Class

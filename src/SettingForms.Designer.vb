@@ -28,6 +28,7 @@ Partial Class SettingForms
         '
         'LstFusoHorario
         '
+        Me.LstFusoHorario.DisplayMember = "Id"
         Me.LstFusoHorario.FormattingEnabled = True
         Me.LstFusoHorario.Location = New System.Drawing.Point(12, 12)
         Me.LstFusoHorario.Name = "LstFusoHorario"
