@@ -6,15 +6,14 @@ Imports System.Net
 Imports MySql.Data.MySqlClient
 
 Module CronServer
-    Private conexao As String = "server=127.0.0.1;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=cynonix_twitch;sslMode=None"
+    Private Const conexao As String = "server=127.0.0.1;user id=YOUR_DB_USER;Password=YOUR_DB_PASSWORD;database=cynonix_twitch;sslMode=None"
     Private ReadOnly online As New HashSet(Of String)
     Private ReadOnly pontos As New Dictionary(Of String, Integer)
     Private ReadOnly registros As New List(Of String)
     Private somaAnterior As Object
     Private mudouEm As DateTime = DateTime.MinValue
 
-    Sub Main(args As String())
-        If args.Length > 0 Then conexao = args(0)
+    Sub Main()
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:8080/")
         listener.Start()
