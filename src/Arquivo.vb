@@ -39,6 +39,8 @@ Public NotInheritable Class Arquivo
         Dim p As New ProcessStartInfo()
         ' With the .NET Framework default of shell execute, links and documents open in their
         ' associated program. Mono's shell execute never reaches xdg-open, so there it is called.
+        ' A link that is still empty opens nothing.
+        If arquivo = "" Then Return
         p.FileName = arquivo
         If Environment.OSVersion.Platform = PlatformID.Unix Then
             p.FileName = "xdg-open"

@@ -52,7 +52,11 @@ Public Class FrmAgenda
 
         AddHandler WebView21.NavigationCompleted, AddressOf WebView21_NavigationCompleted
         AddHandler WebView21.NavigationStarting, AddressOf WebView21_NavigationStarting
-        login_online()
+        Try
+            login_online()
+        Catch ex As WebException
+            MsgLabel.Text = "Erro: " & ex.Message & ". Verifique a sua internet."
+        End Try
 
     End Sub
 
@@ -77,18 +81,19 @@ Public Class FrmAgenda
     Private Sub CheckRefresh()
 
         Try
-            Dim webClient As New WebClient()
-            Dim status As String = webClient.DownloadString(My.Settings.servidor & "handler.php?action=check_refresh")
+            Using webClient As New WebClient()
+                Dim status As String = webClient.DownloadString(My.Settings.servidor & "handler.php?action=check_refresh")
 
-            If status = "1" Then
-                MsgLabel.Text = ""
-                DisableTimer.Start()
+                If status = "1" Then
+                    MsgLabel.Text = ""
+                    DisableTimer.Start()
 
-            ElseIf status = "0" Then
-                MsgLabel.Text = ""
-                DisableTimer.Stop()
+                ElseIf status = "0" Then
+                    MsgLabel.Text = ""
+                    DisableTimer.Stop()
 
-            End If
+                End If
+            End Using
         Catch ex As WebException
             MsgLabel.Text = "Erro: " & ex.Message & ". Verifique a sua internet."
             DisableTimer.Stop()
@@ -160,7 +165,11 @@ Public Class FrmAgenda
             LblItem.Text = .Items(Index).SubItems(item).Text
             TxtComplemento.Text = .Items(Index).SubItems(Complemento).Text
             TxtURL.Text = .Items(Index).SubItems(Complemento).Text
-            WebView21.Source = New System.Uri(TxtURL.Text)
+            Try
+                WebView21.Source = New System.Uri(TxtURL.Text)
+            Catch ex As System.UriFormatException
+                MessageBox.Show("The URL must be fully styled, such as the prefix. http[s]://")
+            End Try
         End With
     End Sub
     Private Sub NovoToolStripButton_Click(sender As Object, e As EventArgs) Handles NovoToolStripButton.Click
@@ -211,7 +220,11 @@ Public Class FrmAgenda
                                 Else
                                     TxtURL.Text = item.SubItems(Complemento).Text
                                     TxtStreameA.Text = item.SubItems(Descricao).Text
-                                    WebView21.Source = New System.Uri(item.SubItems(Complemento).Text)
+                                    Try
+                                        WebView21.Source = New System.Uri(item.SubItems(Complemento).Text)
+                                    Catch ex As System.UriFormatException
+                                        MsgLabel.Text = "The URL must be fully styled, such as the prefix. http[s]://"
+                                    End Try
                                     txtURLA.Text = item.SubItems(Descricao).Text
                                     txtHorarioA.Text = item.SubItems(Datahorario).Text
                                     txtCanalA.Text = item.SubItems(Complemento).Text
@@ -531,7 +544,7 @@ Public Class FrmAgenda
     End Sub
 
     Private Sub DiscordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DiscordToolStripMenuItem.Click
-        Process.Start(Discord)
+        Arquivo.Abrir(Discord)
     End Sub
     Private Sub NETFramework472ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NETFramework472ToolStripMenuItem.Click
         Arquivo.Abrir("https://dotnet.microsoft.com/en-us/download/dotnet-framework/thank-you/net472-web-installer")
@@ -562,17 +575,17 @@ Public Class FrmAgenda
 
     Private Sub AgendaDeHoráriosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AgendaDeHoráriosToolStripMenuItem.Click
         'link agenda caso hajá pagina
-        Process.Start(AgendaHorario)
+        Arquivo.Abrir(AgendaHorario)
     End Sub
 
     Private Sub SobreATGMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SobreATGMToolStripMenuItem.Click
         'link apresentação de grupo
-        Process.Start(Sobre)
+        Arquivo.Abrir(Sobre)
     End Sub
 
     Private Sub ManualDoStreamerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManualDoStreamerToolStripMenuItem.Click
         'link direto para Manual
-        Process.Start(Manual)
+        Arquivo.Abrir(Manual)
     End Sub
 
     Private Sub SiteOficialToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SiteOficialToolStripMenuItem.Click
@@ -585,7 +598,7 @@ Public Class FrmAgenda
 
     Private Sub FormulárioDeRegistoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FormulárioDeRegistoToolStripMenuItem.Click
         'Centro de registro para streamer
-        Process.Start("") 'link direto para formulário
+        Arquivo.Abrir("") 'link direto para formulário
     End Sub
 
     Private Sub WebLurkToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WebLurkToolStripMenuItem.Click

@@ -48,12 +48,17 @@ Public Class ServidoresTests
             Esperar(Function() Textos(form).SequenceEqual({"Mudou"}), 70)
 
             Settings("servidor") = "http://127.0.0.1:9/"
+            Dim segundo As FrmAgenda
             Try
                 Esperar(Function() form.MsgLabel.Text.StartsWith("Erro: "), 25)
                 Assert.EndsWith(". Verifique a sua internet.", form.MsgLabel.Text)
+                ' Started while the server is unreachable, the window opens and shows the same error.
+                segundo = Abrir()
+                Assert.EndsWith(". Verifique a sua internet.", segundo.MsgLabel.Text)
             Finally
                 Settings("servidor") = Settings.Properties("servidor").DefaultValue
             End Try
+            Fechar(segundo)
         Finally
             Fechar(form)
         End Try
