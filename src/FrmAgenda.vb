@@ -129,7 +129,7 @@ Public Class FrmAgenda
     Private Sub InserirTarefa()
         Dim numItem As Integer = 1
         With ListView1
-            If .Items.Count > 0 Then numItem = .Items(.Items.Count - 1).SubItems(0).Text + 1
+            If .Items.Count > 0 Then numItem = .Items(.Items.Count - 1).SubItems(item).Text + 1
             .Items.Add(New ListViewItem(New String() {numItem, TxtDescricao.Text, MskDataHorario.Text, CmbTipo.Text, TxtComplemento.Text, "1 -Live Agendada"}))
         End With
     End Sub
@@ -196,7 +196,7 @@ Public Class FrmAgenda
                 Dim todosItensAntigos As Boolean = False
                 For i As Integer = 0 To .Items.Count - 1
                     Dim item As ListViewItem = .Items(i)
-                    horario = Convert.ToDateTime(item.SubItems(2).Text)
+                    horario = Convert.ToDateTime(item.SubItems(Datahorario).Text)
                     If Not (horario > userDateTime) Then
                         todosItensAntigos = True
                         Exit For
@@ -206,7 +206,7 @@ Public Class FrmAgenda
 
                     For i As Integer = 0 To .Items.Count - 1
                         Dim item As ListViewItem = .Items(i)
-                        horario = Convert.ToDateTime(item.SubItems(2).Text)
+                        horario = Convert.ToDateTime(item.SubItems(Datahorario).Text)
 
                         If Not (horario > userDateTime) Then
                             Dim st As String = item.SubItems(Status).Text.Substring(0, 1)
@@ -239,7 +239,7 @@ Public Class FrmAgenda
                                     Dim duracaoMedia As TimeSpan
                                     If i < .Items.Count - 1 Then
                                         Dim proximaItem As ListViewItem = .Items(i + 1)
-                                        Dim proximoHorario As DateTime = Convert.ToDateTime(proximaItem.SubItems(2).Text)
+                                        Dim proximoHorario As DateTime = Convert.ToDateTime(proximaItem.SubItems(Datahorario).Text)
                                         duracaoMedia = proximoHorario - horario
                                     Else
                                         duracaoMedia = TimeSpan.FromMinutes(60) ' Defina uma duração padrão para o último item da lista, se necessário
@@ -512,10 +512,10 @@ Public Class FrmAgenda
         ' Obtém a próxima tarefa da lista
 
         For Each item As ListViewItem In listView.Items
-            Dim horarioTarefa As DateTime = Convert.ToDateTime(item.SubItems(2).Text) ' Coluna 2 é a coluna do horário
+            Dim horarioTarefa As DateTime = Convert.ToDateTime(item.SubItems(Datahorario).Text)
 
             If horarioTarefa > horaAtual Then
-                If proximaTarefa Is Nothing OrElse horarioTarefa < Convert.ToDateTime(proximaTarefa.SubItems(2).Text) Then
+                If proximaTarefa Is Nothing OrElse horarioTarefa < Convert.ToDateTime(proximaTarefa.SubItems(Datahorario).Text) Then
                     proximaTarefa = item
                 End If
             End If
