@@ -3,10 +3,7 @@ Imports MySql.Data.MySqlClient
 
 Public NotInheritable Class Arquivo
     Private Shared Function ObterConexao() As MySqlConnection
-        Dim connectionString = My.Settings.conexao_agenda
-        Dim conexao As New MySqlConnection(connectionString)
-
-        Return conexao
+        Return New MySqlConnection(My.Settings.conexao_agenda)
     End Function
 
     Public Shared Sub CarregarLista(ListView1 As ListView)

@@ -5,7 +5,6 @@ Imports MySql.Data.MySqlClient
 Module Connection
     Public Conn As New MySqlConnection
     Dim Result As Boolean
-    Dim StrConn As String
     Public Function OpenDB() As Boolean
 
         Try
@@ -13,9 +12,7 @@ Module Connection
             ' returned again.
             If Conn.State = ConnectionState.Closed Then
 
-                StrConn = My.Settings.conexao_db
-
-                Conn.ConnectionString = StrConn
+                Conn.ConnectionString = My.Settings.conexao_db
                 Conn.Open()
                 Result = True
 

@@ -44,7 +44,7 @@ Public Class FrmAgenda
         FetchDataA(My.Settings.Username)
 
         TabTime.Interval = 2000
-        TxtStreamer.Text = My.Settings.streamer.ToString
+        TxtStreamer.Text = My.Settings.streamer
         TxtID.Text = My.Settings.id.ToString
         AtaulizaLista20s.Enabled = True
         Salve6m.Start()
@@ -189,9 +189,8 @@ Public Class FrmAgenda
             If .Items.Count > 0 Then
                 ' Loop through the items in the ListView
                 Dim horario As DateTime
-                Dim now As DateTime = DateTime.Now
                 Dim userTimeZone As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById(My.Settings.Username)
-                Dim userDateTime As DateTime = TimeZoneInfo.ConvertTime(now, userTimeZone)
+                Dim userDateTime As DateTime = TimeZoneInfo.ConvertTime(DateTime.Now, userTimeZone)
 
                 Dim todosItensAntigos As Boolean = False
                 For i As Integer = 0 To .Items.Count - 1
@@ -291,8 +290,7 @@ Public Class FrmAgenda
     Public Sub ListSave()
         Try
             For Each item As Object In ListBox1.Items
-                Dim streamer As String = CStr(item)
-                Dim result As String = wClient.DownloadString(String.Format(My.Settings.servidor & "score.php?action=score&viewers={0}&streamer_1={1}&streamer_2={2}&ip_ext=ip_ext&ip_local={3}&host={4}&plataforma={5}&version={6}", TxtStreamer.Text, txtURLA.Text, txtURLB.Text, txtIP.Text, txtHost.Text, plataforma, Versao))
+                wClient.DownloadString(String.Format(My.Settings.servidor & "score.php?action=score&viewers={0}&streamer_1={1}&streamer_2={2}&ip_ext=ip_ext&ip_local={3}&host={4}&plataforma={5}&version={6}", TxtStreamer.Text, txtURLA.Text, txtURLB.Text, txtIP.Text, txtHost.Text, plataforma, Versao))
             Next
         Catch ex As Exception
             ' Lidar com erros ao fazer a solicitação de rede ou obter a pontuação
