@@ -192,16 +192,16 @@ Public Class FrmAgenda
                 Dim userTimeZone As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById(My.Settings.Username)
                 Dim userDateTime As DateTime = TimeZoneInfo.ConvertTime(DateTime.Now, userTimeZone)
 
-                Dim todosItensAntigos As Boolean = False
+                Dim algumItemAntigo As Boolean = False
                 For i As Integer = 0 To .Items.Count - 1
                     Dim item As ListViewItem = .Items(i)
                     horario = Convert.ToDateTime(item.SubItems(Datahorario).Text)
                     If Not (horario > userDateTime) Then
-                        todosItensAntigos = True
+                        algumItemAntigo = True
                         Exit For
                     End If
                 Next
-                If todosItensAntigos Then
+                If algumItemAntigo Then
 
                     For i As Integer = 0 To .Items.Count - 1
                         Dim item As ListViewItem = .Items(i)
