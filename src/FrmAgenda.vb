@@ -559,11 +559,11 @@ Public Class FrmAgenda
 
     Private Sub InstagramToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles InstagramToolStripMenuItem1.Click
         'link instagram Cynonix
-        Process.Start(Instagram)
+        Arquivo.Abrir(Instagram)
     End Sub
 
     Private Sub TikTiokToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Process.Start(Tiktok)
+        Arquivo.Abrir(Tiktok)
     End Sub
 
     Private Sub TwitchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TwitchToolStripMenuItem.Click
@@ -591,7 +591,7 @@ Public Class FrmAgenda
     End Sub
 
     Private Sub TiktokToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TiktokToolStripMenuItem.Click
-        Process.Start(Tiktok)
+        Arquivo.Abrir(Tiktok)
     End Sub
 
     Private Sub FormulárioDeRegistoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FormulárioDeRegistoToolStripMenuItem.Click
